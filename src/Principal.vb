@@ -488,16 +488,7 @@ Public Class Principal
     Private Sub UNIDADES_SelectedIndexChanged(sender As Object, e As EventArgs) Handles UNIDADES.SelectedIndexChanged
         ' This event fires only when the selection changes. Until the first pick, Visible = False
         ' from the designer keeps the label and every floor combo hidden.
-        If UNIDADES.Text = "BARRA FUNDA" Then
-            TXT_ANDAR.Hide()
-            ANDAR_PARAISO.Hide()
-            ANDAR_P1.Hide()
-            ANDAR_P2.Hide()
-            ANDAR_P3.Hide()
-            ANDAR_VLO.Hide()
-        End If
-
-        If UNIDADES.Text = "BERRINI" Then
+        If UNIDADES.Text = "BERRINI" OrElse UNIDADES.Text = "BARRA FUNDA" Then
             TXT_ANDAR.Hide()
             ANDAR_PARAISO.Hide()
             ANDAR_P1.Hide()

@@ -5,7 +5,7 @@
 ''' </summary>
 Public Class Principal
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Principal_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
 
